@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Drives the real Form1 the way a user does: text typed into the boxes, radio buttons checked and
 ''' buttons clicked, reading back the total and the share labels. Each test runs on its own STA
@@ -68,7 +66,7 @@ Public Class Form1Tests
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) Not TypeOf f Is PercentCalc.Form1).ToList()
-                                       Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                       Dim text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                        messages.Add(CStr(text.GetValue(box)))
                                        box.Close()
                                    Next
