@@ -198,6 +198,7 @@ Partial Class Form1
         'Suuchi2
         '
         Me.Suuchi2.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Suuchi2.ImeMode = System.Windows.Forms.ImeMode.Disable
         Me.Suuchi2.Location = New System.Drawing.Point(272, 72)
         Me.Suuchi2.Name = "Suuchi2"
         Me.Suuchi2.Size = New System.Drawing.Size(104, 23)
@@ -239,6 +240,7 @@ Partial Class Form1
         'Suuchi3
         '
         Me.Suuchi3.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Suuchi3.ImeMode = System.Windows.Forms.ImeMode.Disable
         Me.Suuchi3.Location = New System.Drawing.Point(272, 104)
         Me.Suuchi3.Name = "Suuchi3"
         Me.Suuchi3.Size = New System.Drawing.Size(104, 23)
@@ -280,6 +282,7 @@ Partial Class Form1
         'Suuchi4
         '
         Me.Suuchi4.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Suuchi4.ImeMode = System.Windows.Forms.ImeMode.Disable
         Me.Suuchi4.Location = New System.Drawing.Point(272, 136)
         Me.Suuchi4.Name = "Suuchi4"
         Me.Suuchi4.Size = New System.Drawing.Size(104, 23)
@@ -321,6 +324,7 @@ Partial Class Form1
         'Suuchi5
         '
         Me.Suuchi5.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Suuchi5.ImeMode = System.Windows.Forms.ImeMode.Disable
         Me.Suuchi5.Location = New System.Drawing.Point(272, 168)
         Me.Suuchi5.Name = "Suuchi5"
         Me.Suuchi5.Size = New System.Drawing.Size(104, 23)
@@ -362,6 +366,7 @@ Partial Class Form1
         'Suuchi6
         '
         Me.Suuchi6.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Suuchi6.ImeMode = System.Windows.Forms.ImeMode.Disable
         Me.Suuchi6.Location = New System.Drawing.Point(272, 200)
         Me.Suuchi6.Name = "Suuchi6"
         Me.Suuchi6.Size = New System.Drawing.Size(104, 23)
@@ -403,6 +408,7 @@ Partial Class Form1
         'Suuchi7
         '
         Me.Suuchi7.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Suuchi7.ImeMode = System.Windows.Forms.ImeMode.Disable
         Me.Suuchi7.Location = New System.Drawing.Point(272, 232)
         Me.Suuchi7.Name = "Suuchi7"
         Me.Suuchi7.Size = New System.Drawing.Size(104, 23)
@@ -444,6 +450,7 @@ Partial Class Form1
         'Suuchi8
         '
         Me.Suuchi8.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Suuchi8.ImeMode = System.Windows.Forms.ImeMode.Disable
         Me.Suuchi8.Location = New System.Drawing.Point(272, 264)
         Me.Suuchi8.Name = "Suuchi8"
         Me.Suuchi8.Size = New System.Drawing.Size(104, 23)
@@ -485,6 +492,7 @@ Partial Class Form1
         'Suuchi9
         '
         Me.Suuchi9.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Suuchi9.ImeMode = System.Windows.Forms.ImeMode.Disable
         Me.Suuchi9.Location = New System.Drawing.Point(272, 296)
         Me.Suuchi9.Name = "Suuchi9"
         Me.Suuchi9.Size = New System.Drawing.Size(104, 23)
@@ -526,6 +534,7 @@ Partial Class Form1
         'Suuchi10
         '
         Me.Suuchi10.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Suuchi10.ImeMode = System.Windows.Forms.ImeMode.Disable
         Me.Suuchi10.Location = New System.Drawing.Point(272, 328)
         Me.Suuchi10.Name = "Suuchi10"
         Me.Suuchi10.Size = New System.Drawing.Size(104, 23)
