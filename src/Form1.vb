@@ -546,7 +546,7 @@ Public Class Form1
         ' The total is written back in the same CStr form the item handlers use. The text is then
         ' unchanged, so this does not raise its own TextChanged again. A different number format
         ' here would re-enter this handler once.
-        Suuchi11.Text = CStr(Val(wksu11))
+        Suuchi11.Text = CStr(wksu11)
 
         ' The radio buttons choose 0, 1 or 2 decimals. The Else branch covers RadioButton3 and
         ' also the case where none is checked.
@@ -555,82 +555,82 @@ Public Class Form1
             ' Format with "0%" multiplies by 100 and rounds. With values 1, 1 and 1 the total is 3
             ' and each share is 0.3333..., shown as "33%". Shares are rounded one by one, so the
             ' shown item shares can add up to 99% while Per11 reads 100%.
-            wksu12 = Val(wksu1 / wksu11)
+            wksu12 = wksu1 / wksu11
             Per1.Text = Format$(wksu12, "0%")
-            wksu13 = Val(wksu2 / wksu11)
+            wksu13 = wksu2 / wksu11
             Per2.Text = Format$(wksu13, "0%")
-            wksu14 = Val(wksu3 / wksu11)
+            wksu14 = wksu3 / wksu11
             Per3.Text = Format$(wksu14, "0%")
-            wksu15 = Val(wksu4 / wksu11)
+            wksu15 = wksu4 / wksu11
             Per4.Text = Format$(wksu15, "0%")
             ' From here wksu2 to wksu8 are reused to hold shares. Each is overwritten only after
             ' its own item value was divided on an earlier line. Reordering these lines would
             ' divide a share instead of a value.
-            wksu2 = Val(wksu5 / wksu11)
+            wksu2 = wksu5 / wksu11
             Per5.Text = Format$(wksu2, "0%")
-            wksu3 = Val(wksu6 / wksu11)
+            wksu3 = wksu6 / wksu11
             Per6.Text = Format$(wksu3, "0%")
-            wksu4 = Val(wksu7 / wksu11)
+            wksu4 = wksu7 / wksu11
             Per7.Text = Format$(wksu4, "0%")
-            wksu5 = Val(wksu8 / wksu11)
+            wksu5 = wksu8 / wksu11
             Per8.Text = Format$(wksu5, "0%")
-            wksu6 = Val(wksu9 / wksu11)
+            wksu6 = wksu9 / wksu11
             Per9.Text = Format$(wksu6, "0%")
-            wksu7 = Val(wksu10 / wksu11)
+            wksu7 = wksu10 / wksu11
             Per10.Text = Format$(wksu7, "0%")
             ' The total divided by itself gives 1, shown as "100%" whenever the total is not 0.
-            wksu8 = Val(wksu11 / wksu11)
+            wksu8 = wksu11 / wksu11
             Per11.Text = Format$(wksu8, "0%")
 
         ElseIf RadioButton2.Checked = True Then
             ' "0.0%" keeps one decimal, so 1 out of 3 shows as "33.3%".
-            wksu12 = Val(wksu1 / wksu11)
+            wksu12 = wksu1 / wksu11
             Per1.Text = Format$(wksu12, "0.0%")
-            wksu13 = Val(wksu2 / wksu11)
+            wksu13 = wksu2 / wksu11
             Per2.Text = Format$(wksu13, "0.0%")
-            wksu14 = Val(wksu3 / wksu11)
+            wksu14 = wksu3 / wksu11
             Per3.Text = Format$(wksu14, "0.0%")
-            wksu15 = Val(wksu4 / wksu11)
+            wksu15 = wksu4 / wksu11
             Per4.Text = Format$(wksu15, "0.0%")
-            wksu2 = Val(wksu5 / wksu11)
+            wksu2 = wksu5 / wksu11
             Per5.Text = Format$(wksu2, "0.0%")
-            wksu3 = Val(wksu6 / wksu11)
+            wksu3 = wksu6 / wksu11
             Per6.Text = Format$(wksu3, "0.0%")
-            wksu4 = Val(wksu7 / wksu11)
+            wksu4 = wksu7 / wksu11
             Per7.Text = Format$(wksu4, "0.0%")
-            wksu5 = Val(wksu8 / wksu11)
+            wksu5 = wksu8 / wksu11
             Per8.Text = Format$(wksu5, "0.0%")
-            wksu6 = Val(wksu9 / wksu11)
+            wksu6 = wksu9 / wksu11
             Per9.Text = Format$(wksu6, "0.0%")
-            wksu7 = Val(wksu10 / wksu11)
+            wksu7 = wksu10 / wksu11
             Per10.Text = Format$(wksu7, "0.0%")
-            wksu8 = Val(wksu11 / wksu11)
+            wksu8 = wksu11 / wksu11
             Per11.Text = Format$(wksu8, "0.0%")
 
         Else
 
             ' "0.00%" keeps two decimals, so 1 out of 3 shows as "33.33%".
-            wksu12 = Val(wksu1 / wksu11)
+            wksu12 = wksu1 / wksu11
             Per1.Text = Format$(wksu12, "0.00%")
-            wksu13 = Val(wksu2 / wksu11)
+            wksu13 = wksu2 / wksu11
             Per2.Text = Format$(wksu13, "0.00%")
-            wksu14 = Val(wksu3 / wksu11)
+            wksu14 = wksu3 / wksu11
             Per3.Text = Format$(wksu14, "0.00%")
-            wksu15 = Val(wksu4 / wksu11)
+            wksu15 = wksu4 / wksu11
             Per4.Text = Format$(wksu15, "0.00%")
-            wksu2 = Val(wksu5 / wksu11)
+            wksu2 = wksu5 / wksu11
             Per5.Text = Format$(wksu2, "0.00%")
-            wksu3 = Val(wksu6 / wksu11)
+            wksu3 = wksu6 / wksu11
             Per6.Text = Format$(wksu3, "0.00%")
-            wksu4 = Val(wksu7 / wksu11)
+            wksu4 = wksu7 / wksu11
             Per7.Text = Format$(wksu4, "0.00%")
-            wksu5 = Val(wksu8 / wksu11)
+            wksu5 = wksu8 / wksu11
             Per8.Text = Format$(wksu5, "0.00%")
-            wksu6 = Val(wksu9 / wksu11)
+            wksu6 = wksu9 / wksu11
             Per9.Text = Format$(wksu6, "0.00%")
-            wksu7 = Val(wksu10 / wksu11)
+            wksu7 = wksu10 / wksu11
             Per10.Text = Format$(wksu7, "0.00%")
-            wksu8 = Val(wksu11 / wksu11)
+            wksu8 = wksu11 / wksu11
             Per11.Text = Format$(wksu8, "0.00%")
 
         End If
@@ -694,80 +694,80 @@ Public Class Form1
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
 
         ' Normally the same text Suuchi11 already holds, so no extra TextChanged is raised.
-        Suuchi11.Text = CStr(Val(wksu11))
+        Suuchi11.Text = CStr(wksu11)
 
         If RadioButton1.Checked = True Then
 
-            wksu12 = Val(wksu1 / wksu11)
+            wksu12 = wksu1 / wksu11
             Per1.Text = Format$(wksu12, "0%")
-            wksu13 = Val(wksu2 / wksu11)
+            wksu13 = wksu2 / wksu11
             Per2.Text = Format$(wksu13, "0%")
-            wksu14 = Val(wksu3 / wksu11)
+            wksu14 = wksu3 / wksu11
             Per3.Text = Format$(wksu14, "0%")
-            wksu15 = Val(wksu4 / wksu11)
+            wksu15 = wksu4 / wksu11
             Per4.Text = Format$(wksu15, "0%")
-            wksu2 = Val(wksu5 / wksu11)
+            wksu2 = wksu5 / wksu11
             Per5.Text = Format$(wksu2, "0%")
-            wksu3 = Val(wksu6 / wksu11)
+            wksu3 = wksu6 / wksu11
             Per6.Text = Format$(wksu3, "0%")
-            wksu4 = Val(wksu7 / wksu11)
+            wksu4 = wksu7 / wksu11
             Per7.Text = Format$(wksu4, "0%")
-            wksu5 = Val(wksu8 / wksu11)
+            wksu5 = wksu8 / wksu11
             Per8.Text = Format$(wksu5, "0%")
-            wksu6 = Val(wksu9 / wksu11)
+            wksu6 = wksu9 / wksu11
             Per9.Text = Format$(wksu6, "0%")
-            wksu7 = Val(wksu10 / wksu11)
+            wksu7 = wksu10 / wksu11
             Per10.Text = Format$(wksu7, "0%")
-            wksu8 = Val(wksu11 / wksu11)
+            wksu8 = wksu11 / wksu11
             Per11.Text = Format$(wksu8, "0%")
 
         ElseIf RadioButton2.Checked = True Then
-            wksu12 = Val(wksu1 / wksu11)
+            wksu12 = wksu1 / wksu11
             Per1.Text = Format$(wksu12, "0.0%")
-            wksu13 = Val(wksu2 / wksu11)
+            wksu13 = wksu2 / wksu11
             Per2.Text = Format$(wksu13, "0.0%")
-            wksu14 = Val(wksu3 / wksu11)
+            wksu14 = wksu3 / wksu11
             Per3.Text = Format$(wksu14, "0.0%")
-            wksu15 = Val(wksu4 / wksu11)
+            wksu15 = wksu4 / wksu11
             Per4.Text = Format$(wksu15, "0.0%")
-            wksu2 = Val(wksu5 / wksu11)
+            wksu2 = wksu5 / wksu11
             Per5.Text = Format$(wksu2, "0.0%")
-            wksu3 = Val(wksu6 / wksu11)
+            wksu3 = wksu6 / wksu11
             Per6.Text = Format$(wksu3, "0.0%")
-            wksu4 = Val(wksu7 / wksu11)
+            wksu4 = wksu7 / wksu11
             Per7.Text = Format$(wksu4, "0.0%")
-            wksu5 = Val(wksu8 / wksu11)
+            wksu5 = wksu8 / wksu11
             Per8.Text = Format$(wksu5, "0.0%")
-            wksu6 = Val(wksu9 / wksu11)
+            wksu6 = wksu9 / wksu11
             Per9.Text = Format$(wksu6, "0.0%")
-            wksu7 = Val(wksu10 / wksu11)
+            wksu7 = wksu10 / wksu11
             Per10.Text = Format$(wksu7, "0.0%")
-            wksu8 = Val(wksu11 / wksu11)
+            wksu8 = wksu11 / wksu11
             Per11.Text = Format$(wksu8, "0.0%")
 
         Else
 
-            wksu12 = Val(wksu1 / wksu11)
+            wksu12 = wksu1 / wksu11
             Per1.Text = Format$(wksu12, "0.00%")
-            wksu13 = Val(wksu2 / wksu11)
+            wksu13 = wksu2 / wksu11
             Per2.Text = Format$(wksu13, "0.00%")
-            wksu14 = Val(wksu3 / wksu11)
+            wksu14 = wksu3 / wksu11
             Per3.Text = Format$(wksu14, "0.00%")
-            wksu15 = Val(wksu4 / wksu11)
+            wksu15 = wksu4 / wksu11
             Per4.Text = Format$(wksu15, "0.00%")
-            wksu2 = Val(wksu5 / wksu11)
+            wksu2 = wksu5 / wksu11
             Per5.Text = Format$(wksu2, "0.00%")
-            wksu3 = Val(wksu6 / wksu11)
+            wksu3 = wksu6 / wksu11
             Per6.Text = Format$(wksu3, "0.00%")
-            wksu4 = Val(wksu7 / wksu11)
+            wksu4 = wksu7 / wksu11
             Per7.Text = Format$(wksu4, "0.00%")
-            wksu5 = Val(wksu8 / wksu11)
+            wksu5 = wksu8 / wksu11
             Per8.Text = Format$(wksu5, "0.00%")
-            wksu6 = Val(wksu9 / wksu11)
+            wksu6 = wksu9 / wksu11
             Per9.Text = Format$(wksu6, "0.00%")
-            wksu7 = Val(wksu10 / wksu11)
+            wksu7 = wksu10 / wksu11
             Per10.Text = Format$(wksu7, "0.00%")
-            wksu8 = Val(wksu11 / wksu11)
+            wksu8 = wksu11 / wksu11
             Per11.Text = Format$(wksu8, "0.00%")
 
         End If
@@ -825,80 +825,80 @@ Public Class Form1
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
 
         ' Normally the same text Suuchi11 already holds, so no extra TextChanged is raised.
-        Suuchi11.Text = CStr(Val(wksu11))
+        Suuchi11.Text = CStr(wksu11)
 
         If RadioButton1.Checked = True Then
 
-            wksu12 = Val(wksu1 / wksu11)
+            wksu12 = wksu1 / wksu11
             Per1.Text = Format$(wksu12, "0%")
-            wksu13 = Val(wksu2 / wksu11)
+            wksu13 = wksu2 / wksu11
             Per2.Text = Format$(wksu13, "0%")
-            wksu14 = Val(wksu3 / wksu11)
+            wksu14 = wksu3 / wksu11
             Per3.Text = Format$(wksu14, "0%")
-            wksu15 = Val(wksu4 / wksu11)
+            wksu15 = wksu4 / wksu11
             Per4.Text = Format$(wksu15, "0%")
-            wksu2 = Val(wksu5 / wksu11)
+            wksu2 = wksu5 / wksu11
             Per5.Text = Format$(wksu2, "0%")
-            wksu3 = Val(wksu6 / wksu11)
+            wksu3 = wksu6 / wksu11
             Per6.Text = Format$(wksu3, "0%")
-            wksu4 = Val(wksu7 / wksu11)
+            wksu4 = wksu7 / wksu11
             Per7.Text = Format$(wksu4, "0%")
-            wksu5 = Val(wksu8 / wksu11)
+            wksu5 = wksu8 / wksu11
             Per8.Text = Format$(wksu5, "0%")
-            wksu6 = Val(wksu9 / wksu11)
+            wksu6 = wksu9 / wksu11
             Per9.Text = Format$(wksu6, "0%")
-            wksu7 = Val(wksu10 / wksu11)
+            wksu7 = wksu10 / wksu11
             Per10.Text = Format$(wksu7, "0%")
-            wksu8 = Val(wksu11 / wksu11)
+            wksu8 = wksu11 / wksu11
             Per11.Text = Format$(wksu8, "0%")
 
         ElseIf RadioButton2.Checked = True Then
-            wksu12 = Val(wksu1 / wksu11)
+            wksu12 = wksu1 / wksu11
             Per1.Text = Format$(wksu12, "0.0%")
-            wksu13 = Val(wksu2 / wksu11)
+            wksu13 = wksu2 / wksu11
             Per2.Text = Format$(wksu13, "0.0%")
-            wksu14 = Val(wksu3 / wksu11)
+            wksu14 = wksu3 / wksu11
             Per3.Text = Format$(wksu14, "0.0%")
-            wksu15 = Val(wksu4 / wksu11)
+            wksu15 = wksu4 / wksu11
             Per4.Text = Format$(wksu15, "0.0%")
-            wksu2 = Val(wksu5 / wksu11)
+            wksu2 = wksu5 / wksu11
             Per5.Text = Format$(wksu2, "0.0%")
-            wksu3 = Val(wksu6 / wksu11)
+            wksu3 = wksu6 / wksu11
             Per6.Text = Format$(wksu3, "0.0%")
-            wksu4 = Val(wksu7 / wksu11)
+            wksu4 = wksu7 / wksu11
             Per7.Text = Format$(wksu4, "0.0%")
-            wksu5 = Val(wksu8 / wksu11)
+            wksu5 = wksu8 / wksu11
             Per8.Text = Format$(wksu5, "0.0%")
-            wksu6 = Val(wksu9 / wksu11)
+            wksu6 = wksu9 / wksu11
             Per9.Text = Format$(wksu6, "0.0%")
-            wksu7 = Val(wksu10 / wksu11)
+            wksu7 = wksu10 / wksu11
             Per10.Text = Format$(wksu7, "0.0%")
-            wksu8 = Val(wksu11 / wksu11)
+            wksu8 = wksu11 / wksu11
             Per11.Text = Format$(wksu8, "0.0%")
 
         Else
 
-            wksu12 = Val(wksu1 / wksu11)
+            wksu12 = wksu1 / wksu11
             Per1.Text = Format$(wksu12, "0.00%")
-            wksu13 = Val(wksu2 / wksu11)
+            wksu13 = wksu2 / wksu11
             Per2.Text = Format$(wksu13, "0.00%")
-            wksu14 = Val(wksu3 / wksu11)
+            wksu14 = wksu3 / wksu11
             Per3.Text = Format$(wksu14, "0.00%")
-            wksu15 = Val(wksu4 / wksu11)
+            wksu15 = wksu4 / wksu11
             Per4.Text = Format$(wksu15, "0.00%")
-            wksu2 = Val(wksu5 / wksu11)
+            wksu2 = wksu5 / wksu11
             Per5.Text = Format$(wksu2, "0.00%")
-            wksu3 = Val(wksu6 / wksu11)
+            wksu3 = wksu6 / wksu11
             Per6.Text = Format$(wksu3, "0.00%")
-            wksu4 = Val(wksu7 / wksu11)
+            wksu4 = wksu7 / wksu11
             Per7.Text = Format$(wksu4, "0.00%")
-            wksu5 = Val(wksu8 / wksu11)
+            wksu5 = wksu8 / wksu11
             Per8.Text = Format$(wksu5, "0.00%")
-            wksu6 = Val(wksu9 / wksu11)
+            wksu6 = wksu9 / wksu11
             Per9.Text = Format$(wksu6, "0.00%")
-            wksu7 = Val(wksu10 / wksu11)
+            wksu7 = wksu10 / wksu11
             Per10.Text = Format$(wksu7, "0.00%")
-            wksu8 = Val(wksu11 / wksu11)
+            wksu8 = wksu11 / wksu11
             Per11.Text = Format$(wksu8, "0.00%")
 
         End If
@@ -956,80 +956,80 @@ Public Class Form1
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
 
         ' Normally the same text Suuchi11 already holds, so no extra TextChanged is raised.
-        Suuchi11.Text = CStr(Val(wksu11))
+        Suuchi11.Text = CStr(wksu11)
 
         If RadioButton1.Checked = True Then
 
-            wksu12 = Val(wksu1 / wksu11)
+            wksu12 = wksu1 / wksu11
             Per1.Text = Format$(wksu12, "0%")
-            wksu13 = Val(wksu2 / wksu11)
+            wksu13 = wksu2 / wksu11
             Per2.Text = Format$(wksu13, "0%")
-            wksu14 = Val(wksu3 / wksu11)
+            wksu14 = wksu3 / wksu11
             Per3.Text = Format$(wksu14, "0%")
-            wksu15 = Val(wksu4 / wksu11)
+            wksu15 = wksu4 / wksu11
             Per4.Text = Format$(wksu15, "0%")
-            wksu2 = Val(wksu5 / wksu11)
+            wksu2 = wksu5 / wksu11
             Per5.Text = Format$(wksu2, "0%")
-            wksu3 = Val(wksu6 / wksu11)
+            wksu3 = wksu6 / wksu11
             Per6.Text = Format$(wksu3, "0%")
-            wksu4 = Val(wksu7 / wksu11)
+            wksu4 = wksu7 / wksu11
             Per7.Text = Format$(wksu4, "0%")
-            wksu5 = Val(wksu8 / wksu11)
+            wksu5 = wksu8 / wksu11
             Per8.Text = Format$(wksu5, "0%")
-            wksu6 = Val(wksu9 / wksu11)
+            wksu6 = wksu9 / wksu11
             Per9.Text = Format$(wksu6, "0%")
-            wksu7 = Val(wksu10 / wksu11)
+            wksu7 = wksu10 / wksu11
             Per10.Text = Format$(wksu7, "0%")
-            wksu8 = Val(wksu11 / wksu11)
+            wksu8 = wksu11 / wksu11
             Per11.Text = Format$(wksu8, "0%")
 
         ElseIf RadioButton2.Checked = True Then
-            wksu12 = Val(wksu1 / wksu11)
+            wksu12 = wksu1 / wksu11
             Per1.Text = Format$(wksu12, "0.0%")
-            wksu13 = Val(wksu2 / wksu11)
+            wksu13 = wksu2 / wksu11
             Per2.Text = Format$(wksu13, "0.0%")
-            wksu14 = Val(wksu3 / wksu11)
+            wksu14 = wksu3 / wksu11
             Per3.Text = Format$(wksu14, "0.0%")
-            wksu15 = Val(wksu4 / wksu11)
+            wksu15 = wksu4 / wksu11
             Per4.Text = Format$(wksu15, "0.0%")
-            wksu2 = Val(wksu5 / wksu11)
+            wksu2 = wksu5 / wksu11
             Per5.Text = Format$(wksu2, "0.0%")
-            wksu3 = Val(wksu6 / wksu11)
+            wksu3 = wksu6 / wksu11
             Per6.Text = Format$(wksu3, "0.0%")
-            wksu4 = Val(wksu7 / wksu11)
+            wksu4 = wksu7 / wksu11
             Per7.Text = Format$(wksu4, "0.0%")
-            wksu5 = Val(wksu8 / wksu11)
+            wksu5 = wksu8 / wksu11
             Per8.Text = Format$(wksu5, "0.0%")
-            wksu6 = Val(wksu9 / wksu11)
+            wksu6 = wksu9 / wksu11
             Per9.Text = Format$(wksu6, "0.0%")
-            wksu7 = Val(wksu10 / wksu11)
+            wksu7 = wksu10 / wksu11
             Per10.Text = Format$(wksu7, "0.0%")
-            wksu8 = Val(wksu11 / wksu11)
+            wksu8 = wksu11 / wksu11
             Per11.Text = Format$(wksu8, "0.0%")
 
         Else
 
-            wksu12 = Val(wksu1 / wksu11)
+            wksu12 = wksu1 / wksu11
             Per1.Text = Format$(wksu12, "0.00%")
-            wksu13 = Val(wksu2 / wksu11)
+            wksu13 = wksu2 / wksu11
             Per2.Text = Format$(wksu13, "0.00%")
-            wksu14 = Val(wksu3 / wksu11)
+            wksu14 = wksu3 / wksu11
             Per3.Text = Format$(wksu14, "0.00%")
-            wksu15 = Val(wksu4 / wksu11)
+            wksu15 = wksu4 / wksu11
             Per4.Text = Format$(wksu15, "0.00%")
-            wksu2 = Val(wksu5 / wksu11)
+            wksu2 = wksu5 / wksu11
             Per5.Text = Format$(wksu2, "0.00%")
-            wksu3 = Val(wksu6 / wksu11)
+            wksu3 = wksu6 / wksu11
             Per6.Text = Format$(wksu3, "0.00%")
-            wksu4 = Val(wksu7 / wksu11)
+            wksu4 = wksu7 / wksu11
             Per7.Text = Format$(wksu4, "0.00%")
-            wksu5 = Val(wksu8 / wksu11)
+            wksu5 = wksu8 / wksu11
             Per8.Text = Format$(wksu5, "0.00%")
-            wksu6 = Val(wksu9 / wksu11)
+            wksu6 = wksu9 / wksu11
             Per9.Text = Format$(wksu6, "0.00%")
-            wksu7 = Val(wksu10 / wksu11)
+            wksu7 = wksu10 / wksu11
             Per10.Text = Format$(wksu7, "0.00%")
-            wksu8 = Val(wksu11 / wksu11)
+            wksu8 = wksu11 / wksu11
             Per11.Text = Format$(wksu8, "0.00%")
 
         End If
