@@ -111,7 +111,6 @@ Public Class Form1
         wksu8 = Val(Suuchi8.Text)
         wksu9 = Val(Suuchi9.Text)
         wksu10 = Val(Suuchi10.Text)
-        wksu11 = Val(Suuchi11.Text)
 
         '合計の自動計算
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
@@ -159,7 +158,6 @@ Public Class Form1
         wksu8 = Val(Suuchi8.Text)
         wksu9 = Val(Suuchi9.Text)
         wksu10 = Val(Suuchi10.Text)
-        wksu11 = Val(Suuchi11.Text)
 
         '合計の自動計算
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
@@ -202,7 +200,6 @@ Public Class Form1
         wksu8 = Val(Suuchi8.Text)
         wksu9 = Val(Suuchi9.Text)
         wksu10 = Val(Suuchi10.Text)
-        wksu11 = Val(Suuchi11.Text)
 
         '合計の自動計算
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
@@ -244,7 +241,6 @@ Public Class Form1
         wksu8 = Val(Suuchi8.Text)
         wksu9 = Val(Suuchi9.Text)
         wksu10 = Val(Suuchi10.Text)
-        wksu11 = Val(Suuchi11.Text)
 
         '合計の自動計算
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
@@ -286,7 +282,6 @@ Public Class Form1
         wksu8 = Val(Suuchi8.Text)
         wksu9 = Val(Suuchi9.Text)
         wksu10 = Val(Suuchi10.Text)
-        wksu11 = Val(Suuchi11.Text)
 
         '合計の自動計算
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
@@ -328,7 +323,6 @@ Public Class Form1
         wksu8 = Val(Suuchi8.Text)
         wksu9 = Val(Suuchi9.Text)
         wksu10 = Val(Suuchi10.Text)
-        wksu11 = Val(Suuchi11.Text)
 
         '合計の自動計算
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
@@ -370,7 +364,6 @@ Public Class Form1
         wksu8 = Val(Suuchi8.Text)
         wksu9 = Val(Suuchi9.Text)
         wksu10 = Val(Suuchi10.Text)
-        wksu11 = Val(Suuchi11.Text)
 
         '合計の自動計算
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
@@ -412,7 +405,6 @@ Public Class Form1
         wksu8 = Val(Suuchi8.Text)
         wksu9 = Val(Suuchi9.Text)
         wksu10 = Val(Suuchi10.Text)
-        wksu11 = Val(Suuchi11.Text)
 
         '合計の自動計算
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
@@ -454,7 +446,6 @@ Public Class Form1
         wksu8 = Val(Suuchi8.Text)
         wksu9 = Val(Suuchi9.Text)
         wksu10 = Val(Suuchi10.Text)
-        wksu11 = Val(Suuchi11.Text)
 
         '合計の自動計算
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
@@ -496,7 +487,6 @@ Public Class Form1
         wksu8 = Val(Suuchi8.Text)
         wksu9 = Val(Suuchi9.Text)
         wksu10 = Val(Suuchi10.Text)
-        wksu11 = Val(Suuchi11.Text)
 
         '合計の自動計算
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
@@ -538,7 +528,6 @@ Public Class Form1
         wksu8 = Val(Suuchi8.Text)
         wksu9 = Val(Suuchi9.Text)
         wksu10 = Val(Suuchi10.Text)
-        wksu11 = Val(Suuchi11.Text)
 
         '合計の自動計算
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
@@ -688,7 +677,6 @@ Public Class Form1
         wksu8 = Val(Suuchi8.Text)
         wksu9 = Val(Suuchi9.Text)
         wksu10 = Val(Suuchi10.Text)
-        wksu11 = Val(Suuchi11.Text)
 
         '合計の自動計算
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
@@ -819,7 +807,6 @@ Public Class Form1
         wksu8 = Val(Suuchi8.Text)
         wksu9 = Val(Suuchi9.Text)
         wksu10 = Val(Suuchi10.Text)
-        wksu11 = Val(Suuchi11.Text)
 
         '合計の自動計算
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
@@ -950,7 +937,6 @@ Public Class Form1
         wksu8 = Val(Suuchi8.Text)
         wksu9 = Val(Suuchi9.Text)
         wksu10 = Val(Suuchi10.Text)
-        wksu11 = Val(Suuchi11.Text)
 
         '合計の自動計算
         wksu11 = wksu1 + wksu2 + wksu3 + wksu4 + wksu5 + wksu6 + wksu7 + wksu8 + wksu9 + wksu10
